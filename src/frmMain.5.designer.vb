@@ -1,0 +1,67 @@
+Partial Class frmMain
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents ToolStripMenuItem4 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents tabLog As System.Windows.Forms.TabPage
+    Friend WithEvents TableLayoutPanel8 As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents Panel8 As System.Windows.Forms.Panel
+    Friend WithEvents Label16 As System.Windows.Forms.Label
+    Friend WithEvents dgLog As System.Windows.Forms.DataGridView
+    Friend WithEvents ctxCheck As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents CopyToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ctxLog As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents CopyToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents tabAscEdit As System.Windows.Forms.TabPage
+    Friend WithEvents TableLayoutPanel13 As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents dgAscEdit As System.Windows.Forms.DataGridView
+    Friend WithEvents Panel13 As System.Windows.Forms.Panel
+    Friend WithEvents Label21 As System.Windows.Forms.Label
+    Friend WithEvents tabLtchEdit As System.Windows.Forms.TabPage
+    Friend WithEvents TableLayoutPanel9 As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents dgLtchEdit As System.Windows.Forms.DataGridView
+    Friend WithEvents Panel9 As System.Windows.Forms.Panel
+    Friend WithEvents Label17 As System.Windows.Forms.Label
+    Friend WithEvents tabSnfEdit As System.Windows.Forms.TabPage
+    Friend WithEvents TableLayoutPanel10 As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents dgSnfEdit As System.Windows.Forms.DataGridView
+    Friend WithEvents Panel10 As System.Windows.Forms.Panel
+    Friend WithEvents Label18 As System.Windows.Forms.Label
+    Friend WithEvents tabEsrdEdit As System.Windows.Forms.TabPage
+    Friend WithEvents TableLayoutPanel11 As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents dgEsrdEdit As System.Windows.Forms.DataGridView
+    Friend WithEvents Panel11 As System.Windows.Forms.Panel
+    Friend WithEvents Label19 As System.Windows.Forms.Label
+    Friend WithEvents tabHhaEdit As System.Windows.Forms.TabPage
+    Friend WithEvents TableLayoutPanel12 As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents dgHhaEdit As System.Windows.Forms.DataGridView
+    Friend WithEvents Panel12 As System.Windows.Forms.Panel
+    Friend WithEvents Label20 As System.Windows.Forms.Label
+    Friend WithEvents bsEditLtch As System.Windows.Forms.BindingSource
+    Friend WithEvents bsEditSnf As System.Windows.Forms.BindingSource
+    Friend WithEvents bsEditEsrd As System.Windows.Forms.BindingSource
+    Friend WithEvents bsEditHha As System.Windows.Forms.BindingSource
+    Friend WithEvents ctxAPC As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents ctxASC As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents ctxDRG As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents ctxPsych As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents ctxRehab As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents ctxLTCH As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents ctxSNF As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents ctxESRD As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents ctxHHA As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents CopyAPC As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CopyASC As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CopyDRG As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CopyPsych As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CopyRehab As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CopyLTCH As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CopySNF As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CopyESRD As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CopyHHA As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents tabTest As System.Windows.Forms.TabPage
+    Friend WithEvents TableLayoutPanel14 As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents Panel14 As System.Windows.Forms.Panel
+    Friend WithEvents Label22 As System.Windows.Forms.Label
+    Friend WithEvents btnTest As System.Windows.Forms.Button
+
+End Class
