@@ -305,6 +305,14 @@ Partial Public Class frmMain
 
     End Sub
 
+    ''' <summary>
+    ''' Choosing a note owner, priority, status, subject or service category marks the settings
+    ''' as changed.
+    ''' </summary>
+    Private Sub cboNoteOptions_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cboNoteOwner.SelectedIndexChanged, cboNotePriority.SelectedIndexChanged, cboNoteStatus.SelectedIndexChanged, cboNoteSubject.SelectedIndexChanged, cboServiceCategory.SelectedIndexChanged
+        gblnChanges = True
+    End Sub
+
     Private Sub menuAbout_Click(sender As Object, e As EventArgs) Handles menuAbout.Click
         frmAbout.ShowDialog()
     End Sub
@@ -678,6 +686,10 @@ Partial Public Class frmMain
     End Sub
 
     Private Sub bsEditRehab_CurrentItemChanged(sender As Object, e As EventArgs) Handles bsEditRehab.CurrentItemChanged
+        gblnChanges = True
+    End Sub
+
+    Private Sub bsEditSnf_CurrentItemChanged(sender As Object, e As EventArgs) Handles bsEditSnf.CurrentItemChanged
         gblnChanges = True
     End Sub
 
