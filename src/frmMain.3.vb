@@ -326,8 +326,12 @@ Partial Public Class frmMain
     End Sub
 
     Private Sub menuConnect_Click(sender As Object, e As EventArgs) Handles menuConnect.Click
-        ' Reconnecting hides the form and runs the load logic again.
+        ' Reconnecting hides the form, empties what the last connection loaded and runs the load
+        ' logic again.
         Me.Visible = False
+        dsAmps.Clear()
+        dsCheck.Clear()
+        dsLog.Clear()
         frmMain_Load(sender, e)
     End Sub
 

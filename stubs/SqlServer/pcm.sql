@@ -1,5 +1,7 @@
 -- Stand-in for Microsoft SQL Server: the seed of its "pcm" database, the tables that the program
 -- reads and writes, with a few rows in each. Run by the stand-in when it creates a new database.
+-- Dates are declared "datetime text": the stand-in sends them as datetime, and SQLite compares
+-- them as text (as ISO dates), also against the program's '29991231'.
 
 CREATE TABLE sql_login (login_name varchar(128) PRIMARY KEY, password varchar(128), can_create_proc bit);
 INSERT INTO sql_login VALUES ('amps_admin', 'admin', 1), ('amps_user', 'user', 0);
@@ -51,7 +53,7 @@ INSERT INTO amps_option VALUES (1, 'ampsapi', 'secret', 1, 0, 1, 1, 1, 1, 1, 2, 
 CREATE TABLE contract (contract_id INTEGER PRIMARY KEY, contract_ud varchar(20), use_allowed_amount bit, use_inpatient_pricing bit, use_outpatient_pricing bit, payment_percent decimal(5,2));
 INSERT INTO contract VALUES (1, 'MEDICARE-IP', 1, 1, 0, 100), (2, 'MEDICARE-OP', 1, 0, 1, 95.5), (3, 'COMMERCIAL', 0, 0, 0, 80), (4, 'BOTH-120', 1, 1, 1, 120);
 
-CREATE TABLE amps_log (amps_log_id INTEGER PRIMARY KEY, log_date datetime, claim_ud varchar(20), message varchar(200));
+CREATE TABLE amps_log (amps_log_id INTEGER PRIMARY KEY, log_date datetime text, claim_ud varchar(20), message varchar(200));
 INSERT INTO amps_log (log_date, claim_ud, message) VALUES ('2026-11-02 08:15:00', 'C1001', 'Priced as inpt'), ('2026-11-02 08:16:30', 'C2001', 'Priced as apc'), ('2026-11-03 09:00:00', 'C9001', 'Claim type not determined');
 
 CREATE TABLE network (network_id INTEGER PRIMARY KEY, network_ud varchar(20));
@@ -66,10 +68,10 @@ INSERT INTO provider_id_map VALUES (1, 1), (3, 3);
 CREATE TABLE provider_network (provider_network_id INTEGER PRIMARY KEY, provider_id int, network_id int);
 INSERT INTO provider_network VALUES (1, 2, 1);
 
-CREATE TABLE provider_contract_assign (provider_contract_assign_id INTEGER PRIMARY KEY, provider_id_map_id int, network_id int, contract_id int, eff_from datetime, eff_thru datetime);
+CREATE TABLE provider_contract_assign (provider_contract_assign_id INTEGER PRIMARY KEY, provider_id_map_id int, network_id int, contract_id int, eff_from datetime text, eff_thru datetime text);
 INSERT INTO provider_contract_assign VALUES (1, 1, NULL, 1, '2025-01-01', NULL), (2, NULL, 1, 2, '2025-01-01', '2026-12-31'), (3, 3, NULL, 4, '2025-01-01', NULL);
 
-CREATE TABLE claim (claim_id INTEGER PRIMARY KEY, claim_ud varchar(20), provider_id int, bill_type varchar(4), first_from_service_date datetime, last_to_service_date datetime);
+CREATE TABLE claim (claim_id INTEGER PRIMARY KEY, claim_ud varchar(20), provider_id int, bill_type varchar(4), first_from_service_date datetime text, last_to_service_date datetime text);
 INSERT INTO claim VALUES (1001, 'C1001', 1, '111', '2026-10-01', '2026-10-05'), (1002, 'C1002', 3, '111', '2026-10-10', '2026-10-24'),
  (2001, 'C2001', 2, '131', '2026-10-12', '2026-10-12'), (9001, 'C9001', 1, '999', '2026-10-20', '2026-10-20');
 GO

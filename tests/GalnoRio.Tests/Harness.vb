@@ -54,6 +54,7 @@ Public Class StandIn
     End Function
 
     Public Sub Dispose() Implements IDisposable.Dispose
+        Registry.LocalMachine.DeleteSubKeyTree("SOFTWARE\ODBC\ODBC.INI\pcm Test")
         If gSql.Connection IsNot Nothing Then gSql.Connection.Close()
         SqlClient.SqlConnection.ClearAllPools()
         Server.Kill()
@@ -96,7 +97,7 @@ Public Class Ui
     ''' <summary>Answers a file dialog with a path and its Save or Open button.</summary>
     Public Function ChooseFile(fileName As String) As Ui
         Return Answer(Sub(f)
-                          Controls(f).OfType(Of ComboBox).First.Text = fileName
+                          Controls(f).OfType(Of ComboBox).First(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown AndAlso c.GetType Is GetType(ComboBox)).Text = fileName
                           Controls(f).OfType(Of Button).First(Function(b) b.Text.Contains("Save") OrElse b.Text.Contains("Open")).PerformClick()
                       End Sub)
     End Function
@@ -152,7 +153,14 @@ Public Class Ui
                 Answered.Add(f)
                 Seen.Add(DialogText(f))
                 Dim action = If(Answers.Count > 0, Answers.Dequeue(), Sub(d As Form) d.DialogResult = DialogResult.Cancel)
-                f.BeginInvoke(action, f)
+                f.BeginInvoke(New Action(Sub()
+                                             Try
+                                                 action(f)
+                                             Catch ex As Exception
+                                                 Seen.Add("answer failed: " & ex.Message)
+                                                 f.DialogResult = DialogResult.Cancel
+                                             End Try
+                                         End Sub))
                 Return
             End If
         Next
@@ -169,6 +177,8 @@ Public Class Ui
 
     ''' <summary>Starts the program's main form as the program does; it shows the login box on Load.</summary>
     Public Shared Function Start() As frmMain
+        gblnChanges = False
+        gblnCreatePermission = False
         Dim main As New frmMain
         main.Show()
         Application.DoEvents()
