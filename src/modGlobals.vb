@@ -10,7 +10,7 @@ Module modGlobals
     Public gblnChanges As Boolean = False
     Public gblnCreatePermission As Boolean = False
     ' The program's documentation is the README shipped beside the executable.
-    Public gstrDocPath As String = IO.Path.Combine(IO.Path.GetDirectoryName(GetType(modGlobals).Assembly.Location), "README.md")
+    Public gstrDocPath As String = IO.Path.Combine(My.Application.Info.DirectoryPath, "README.md")
 
     ''' <summary>
     ''' Reads whether this login may create procedures into gblnCreatePermission. On an error it
@@ -34,8 +34,7 @@ Module modGlobals
     ''' </summary>
     Public Function Reinstall() As Boolean
         Try
-            Dim strFolder As String = IO.Path.Combine(IO.Path.GetDirectoryName(gstrDocPath), "Procedures")
-            For Each strFile As String In IO.Directory.GetFiles(strFolder, "*.sql")
+            For Each strFile As String In IO.Directory.GetFiles(IO.Path.Combine(My.Application.Info.DirectoryPath, "Procedures"), "*.sql")
                 For Each strBatch As String In Regex.Split(IO.File.ReadAllText(strFile), "^\s*GO\s*$", RegexOptions.Multiline Or RegexOptions.IgnoreCase)
                     If strBatch.Trim.Length > 0 Then
                         Using cmd As New SqlCommand(strBatch, gSql.Connection)

@@ -313,7 +313,8 @@ Public Class Session
         answer.U8(&H79) : answer.U32(If(errorText Is Nothing, 0, -6))
         For i = 0 To names.Count - 1
             If Not outputs(i) Then Continue For
-            Dim declaration = declared.FirstOrDefault(Function(d) d(0).Equals(names(i), StringComparison.OrdinalIgnoreCase))
+            Dim paramName = names(i)
+            Dim declaration = declared.FirstOrDefault(Function(d) d(0).Equals(paramName, StringComparison.OrdinalIgnoreCase))
             Dim kind = TokenWriter.KindOf(If(declaration Is Nothing, "nvarchar", declaration(1)))
             answer.U8(&HAC) : answer.U16(i) : answer.BVarchar(names(i)) : answer.U8(1) : answer.U32(0) : answer.U16(&H1)
             answer.TypeInfo(kind) : answer.Value(kind, variables(names(i)))
