@@ -62,4 +62,21 @@ Public Class SaveTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub SaveOfAnEditDeletedMeanwhileShowsTheErrorAndKeepsTheChangesFlagged()
+        Using server As New StandIn
+            Dim ui As New Ui
+            ui.Login().Press(DialogResult.OK).Run(Sub()
+                                                      Dim main = Ui.Start()
+                                                      server.Scalar("DELETE FROM amps_edit WHERE code_ud = 'D01'")
+                                                      Dim row = CType(main.bsEditDrg(0), DataRowView)
+                                                      row("action_id") = 1
+                                                      row.EndEdit()
+                                                      main.menuSave.PerformClick()
+                                                      Assert.True(gblnChanges)
+                                                  End Sub)
+            Assert.StartsWith("Error saving changes:", ui.Seen(1))
+        End Using
+    End Sub
+
 End Class
