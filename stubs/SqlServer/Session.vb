@@ -44,7 +44,7 @@ Public Class Session
                 Select Case type
                     Case &H12 : PreLogin(answer)
                     Case &H10 : If Not Login(message, answer) Then Packets.Send(answer) : Exit Do
-                    Case &H1 : RunBatch(Encoding.Unicode.GetString(message, SkipHeaders(message), message.Length - SkipHeaders(message)), answer)
+                    Case &H1 : RunBatch(Encoding.Unicode.GetString(message.Skip(SkipHeaders(message)).ToArray), answer)
                     Case &H3 : RunRpc(message, answer)
                     Case &H6 : answer.Done(&HFD, &H20, 0, 0)
                     Case Else
@@ -220,8 +220,8 @@ Public Class Session
                     Next
                     answer.Done(doneToken, If(more, DoneMore, 0) Or DoneCount, &HC1, If(found, 1, 0))
                 ElseIf reader.FieldCount > 0 Then
-                    SendRows(reader, answer)
-                    answer.Done(doneToken, If(more, DoneMore, 0) Or DoneCount, &HC1, RowsSent)
+                    Dim rows = SendRows(reader, answer)
+                    answer.Done(doneToken, If(more, DoneMore, 0) Or DoneCount, &HC1, rows)
                 Else
                     Dim verb = Regex.Match(statement, "^\s*(\w+)").Groups(1).Value.ToUpperInvariant
                     Dim command = If(verb = "INSERT", &HC3, If(verb = "DELETE", &HC4, If(verb = "UPDATE", &HC5, &HC6)))
@@ -231,10 +231,11 @@ Public Class Session
         End Using
     End Sub
 
-    Private RowsSent As Integer
-
-    ''' <summary>Sends COLMETADATA and ROW tokens, each column's kind taken from its SQLite type.</summary>
-    Private Sub SendRows(reader As SqliteDataReader, answer As TokenWriter)
+    ''' <summary>
+    ''' Sends COLMETADATA and ROW tokens, each column's kind taken from its SQLite type; returns the
+    ''' number of rows.
+    ''' </summary>
+    Private Function SendRows(reader As SqliteDataReader, answer As TokenWriter) As Integer
         Dim rows As New List(Of Object())
         Dim kinds(reader.FieldCount - 1) As String
         While reader.Read()
@@ -256,8 +257,8 @@ Public Class Session
                 answer.Value(kinds(i), values(i))
             Next
         Next
-        RowsSent = rows.Count
-    End Sub
+        Return rows.Count
+    End Function
 
     ''' <summary>
     ''' Answers an RPC: sp_executesql (procedure id 10, or by name) runs its statement with the
