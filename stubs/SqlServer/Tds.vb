@@ -224,42 +224,21 @@ Public Class TokenReader
         Loop
     End Function
 
-    ''' <summary>Reads a TYPE_INFO and the value after it, as a value SQLite can bind (DBNull for NULL).</summary>
+    ''' <summary>
+    ''' Reads a TYPE_INFO and the value after it, as a value SQLite can bind (DBNull for NULL): the
+    ''' int, bit, varchar, nvarchar and xml parameters that the program sends.
+    ''' </summary>
     Public Function TypedValue() As Object
         Dim type = U8()
         Select Case type
-            Case &H26, &H68, &H6D, &H6F, &H6E ' INTN, BITN, FLTN, DATETIMN, MONEYN
+            Case &H26, &H68 ' INTN, BITN
                 U8()
                 Dim size = U8()
                 If size = 0 Then Return DBNull.Value
                 Dim raw = Take(size)
-                Select Case type
-                    Case &H68 : Return CLng(raw(0))
-                    Case &H6D : Return If(size = 4, CDbl(BitConverter.ToSingle(raw, 0)), BitConverter.ToDouble(raw, 0))
-                    Case &H6F
-                        Dim stamp = New DateTime(1900, 1, 1).AddDays(BitConverter.ToInt32(raw, 0))
-                        If size = 8 Then stamp = stamp.AddMilliseconds(BitConverter.ToUInt32(raw, 4) / 0.3)
-                        Return stamp.ToString("yyyy-MM-dd HH:mm:ss")
-                    Case &H6E : Return If(size = 4, BitConverter.ToInt32(raw, 0), (CLng(BitConverter.ToInt32(raw, 0)) << 32) + BitConverter.ToUInt32(raw, 4)) / 10000.0
-                    Case Else
-                        Dim whole As Long = 0
-                        For i = size - 1 To 0 Step -1
-                            whole = (whole << 8) Or raw(i)
-                        Next
-                        If size < 8 AndAlso (raw(size - 1) And &H80) <> 0 Then whole -= 1L << (size * 8)
-                        Return whole
-                End Select
-            Case &H6A, &H6C ' DECIMALN, NUMERICN
-                U8()
-                U8()
-                Dim scale = U8()
-                Dim size = U8()
-                If size = 0 Then Return DBNull.Value
-                Dim positive = U8() = 1
-                Dim magnitude = New Numerics.BigInteger(Take(size - 1).Concat({CByte(0)}).ToArray)
-                Dim number = CDbl(magnitude) / Math.Pow(10, scale)
-                Return If(positive, number, -number)
-            Case &HE7, &HA7, &HEF, &HAF ' NVARCHAR, BIGVARCHR, NCHAR, BIGCHAR
+                If type = &H68 Then Return CLng(raw(0))
+                Return If(size = 8, BitConverter.ToInt64(raw, 0), CLng(BitConverter.ToInt32(raw, 0)))
+            Case &HE7, &HA7 ' NVARCHAR, BIGVARCHR
                 Dim maxLength = U16()
                 Take(5)
                 Dim raw As Byte()
@@ -270,11 +249,9 @@ Public Class TokenReader
                     raw = If(size = &HFFFF, Nothing, Take(size))
                 End If
                 If raw Is Nothing Then Return DBNull.Value
-                Return If(type = &HE7 OrElse type = &HEF, Encoding.Unicode.GetString(raw), Encoding.Latin1.GetString(raw))
-            Case &HF1 ' XML
-                If U8() = 1 Then
-                    UcsString(U8()) : UcsString(U8()) : UcsString(U16())
-                End If
+                Return If(type = &HE7, Encoding.Unicode.GetString(raw), Encoding.Latin1.GetString(raw))
+            Case &HF1 ' XML, without a schema collection
+                U8()
                 Dim raw = Plp()
                 If raw Is Nothing Then Return DBNull.Value
                 Return Encoding.Unicode.GetString(raw).TrimStart(ChrW(&HFEFF))
