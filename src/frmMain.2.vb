@@ -140,6 +140,9 @@ Partial Public Class frmMain
                         ' Resetting gblnChanges here keeps the loading steps from counting as user
                         ' edits.
                         dsAmps.AcceptChanges()
+                        ' Under Mono, AcceptChanges leaves the combo boxes with no selection, so each
+                        ' bound control takes its value from the option row again.
+                        bs_amps_option.ResetBindings(False)
                         gblnChanges = False
                     Catch ex As Exception
                         ' Any failure while loading shows the full exception text and closes the

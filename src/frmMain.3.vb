@@ -208,6 +208,8 @@ Partial Public Class frmMain
                 End If
 
                 If blnProceed Then
+                    ' Every bound control, the focused one too, pushes its value into its row.
+                    Me.ValidateChildren()
 
                     ' Each grid is committed before its BindingSource so the pending cell edit
                     ' reaches the row, and the row reaches the table, before Update writes it.

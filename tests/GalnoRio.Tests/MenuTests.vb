@@ -148,6 +148,7 @@ Public Class MenuTests
                 Assert.Equal("Save Config and Edits?", ui.Seen(2))
             Next
             Assert.Equal("Yes", server.Scalar("SELECT drg_prefix FROM amps_option"))
+            Assert.Equal("1,1,2,2,2", server.Scalar("SELECT CONCAT(note_category_id, ',', note_subject_id, ',', note_status_id, ',', note_priority_id, ',', service_category_id) FROM amps_option"))
         End Using
     End Sub
 

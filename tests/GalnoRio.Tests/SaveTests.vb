@@ -17,18 +17,19 @@ Public Class SaveTests
     End Sub
 
     <Fact>
-    Public Sub SaveWritesChangedOptions()
+    Public Sub SaveWritesChangedOptionsWithTheFocusedChoiceAndKeepsTheOthers()
         Using server As New StandIn
             Dim ui As New Ui
             ui.Login().Run(Sub()
                                Dim main = Ui.Start()
                                main.chkCreateUdf.Checked = True
                                main.txtDrgPrefix.Text = "XX"
+                               main.cboNoteOwner.Focus()
                                main.cboNoteOwner.SelectedValue = 2
-                               main.ValidateChildren()
                                main.menuSave.PerformClick()
                            End Sub)
             Assert.Equal("1,XX,2", server.Scalar("SELECT CONCAT(create_udf, ',', drg_prefix, ',', note_owner_id) FROM amps_option"))
+            Assert.Equal("1,1,1,2,2", server.Scalar("SELECT CONCAT(note_category_id, ',', note_subject_id, ',', note_status_id, ',', note_priority_id, ',', service_category_id) FROM amps_option"))
         End Using
     End Sub
 
