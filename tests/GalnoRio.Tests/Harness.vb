@@ -166,15 +166,6 @@ Public Class Ui
         Next
     End Sub
 
-    ''' <summary>Lets the message loop run until the condition holds (at most ten seconds).</summary>
-    Public Shared Sub WaitFor(condition As Func(Of Boolean))
-        Dim deadline = DateTime.Now.AddSeconds(10)
-        While Not condition() AndAlso DateTime.Now < deadline
-            Application.DoEvents()
-            Thread.Sleep(10)
-        End While
-    End Sub
-
     ''' <summary>Starts the program's main form as the program does; it shows the login box on Load.</summary>
     Public Shared Function Start() As frmMain
         gblnChanges = False

@@ -141,7 +141,6 @@ Public Class MenuTests
                                                                          Dim main = Ui.Start()
                                                                          main.txtDrgPrefix.Text = answer.ToString
                                                                          main.cboNoteStatus.SelectedValue = 2
-                                                                         main.ValidateChildren()
                                                                          main.menuExit.PerformClick()
                                                                          Assert.False(main.Visible)
                                                                      End Sub)
