@@ -315,6 +315,14 @@ Partial Public Class frmMain
         gblnChanges = True
     End Sub
 
+    ''' <summary>
+    ''' A change in a Config text box or check box marks the settings as changed. Under Mono the
+    ''' option BindingSource raises CurrentItemChanged for its row only once, at loading.
+    ''' </summary>
+    Private Sub txtChkOptions_Changed(sender As Object, e As EventArgs) Handles txtUsername.TextChanged, txtPassword.TextChanged, txtDrgPrefix.TextChanged, chkCreateUdf.CheckedChanged, chkClaimUdf.CheckedChanged, chkCreateNote.CheckedChanged, chkCreateEpisode.CheckedChanged, chkUpdateDrg.CheckedChanged, chkHmoClaim.CheckedChanged
+        gblnChanges = True
+    End Sub
+
     Private Sub menuAbout_Click(sender As Object, e As EventArgs) Handles menuAbout.Click
         frmAbout.ShowDialog()
     End Sub

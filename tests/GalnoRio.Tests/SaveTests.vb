@@ -34,6 +34,21 @@ Public Class SaveTests
     End Sub
 
     <Fact>
+    Public Sub SaveWritesAChangeMadeOnlyInATextBoxAndACheckBox()
+        Using server As New StandIn
+            Dim ui As New Ui
+            ui.Login().Run(Sub()
+                               Dim main = Ui.Start()
+                               main.chkCreateEpisode.Checked = True
+                               main.txtDrgPrefix.Focus()
+                               main.txtDrgPrefix.Text = "XX"
+                               main.menuSave.PerformClick()
+                           End Sub)
+            Assert.Equal("1,XX", server.Scalar("SELECT CONCAT(create_episode, ',', drg_prefix) FROM amps_option"))
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub NineGridsShowTheirEditTypes()
         Using server As New StandIn
             Dim ui As New Ui
