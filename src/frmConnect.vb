@@ -45,6 +45,7 @@ Public Class frmConnect
                 End If
             End If
         Next
+        regSubKey.Close()
     End Sub
     Private Sub btnOkay_Click(sender As System.Object, e As System.EventArgs) Handles btnOkay.Click
         Dim strUserDomain As String = SystemInformation.UserDomainName
@@ -69,7 +70,8 @@ Public Class frmConnect
                 gSql.strServer = regSubKey.GetValue("Server").ToString
                 ' This replaces the DSN display name with the database name stored in that DSN.
                 gSql.strDatabase = regSubKey.GetValue("Database").ToString
-                gSql.strTrusted = regSubKey.GetValue("Trusted_Connection").ToString
+                ' A DSN for a SQL Server login may hold no Trusted_Connection value.
+                gSql.strTrusted = regSubKey.GetValue("Trusted_Connection", "No").ToString
                 regSubKey.Close()
                 regKey.Close()
 
@@ -78,6 +80,7 @@ Public Class frmConnect
 
             Catch err As Exception
                 MsgBox("Error: Data Base Connection" & vbCrLf & err.Message.ToString, MsgBoxStyle.Critical, "Connection Error")
+                blnConnectionError = True
             End Try
         End If
     End Sub

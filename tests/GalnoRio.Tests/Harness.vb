@@ -78,11 +78,11 @@ Public Class Ui
         Return Me
     End Function
 
-    ''' <summary>Answers the login box with the test DSN and a login.</summary>
-    Public Function Login(Optional user As String = "amps_admin", Optional password As String = "admin") As Ui
+    ''' <summary>Answers the login box with a DSN, the test DSN unless told, and a login.</summary>
+    Public Function Login(Optional user As String = "amps_admin", Optional password As String = "admin", Optional dsn As String = "test") As Ui
         Return Answer(Sub(f)
                           Dim box = CType(f, frmConnect)
-                          box.cboDatabase.SelectedItem = "test"
+                          box.cboDatabase.SelectedItem = dsn
                           box.txtUserID.Text = user
                           box.txtUserPWD.Text = password
                           box.btnOkay.PerformClick()
