@@ -416,7 +416,8 @@ Partial Public Class frmMain
         ' Note IIf() returns type Object
 
         If dr.Table.Columns.Contains(col) Then
-            Return IIf(IsDBNull(dr(col)), "NULL", IIf(CBool(dr(col)), 1, 0))
+            If IsDBNull(dr(col)) Then Return "NULL"
+            Return IIf(CBool(dr(col)), 1, 0)
         Else
             Return "NULL"
         End If
@@ -466,6 +467,8 @@ Partial Public Class frmMain
             Dim dsImport As New DataSet("Amps.PCM")
             dsImport.ReadXml(dlgOpen.FileName)
             Dim dtEdits As DataTable = dsImport.Tables("amps_edit")
+            ' A file exported while amps_edit was empty holds no edits table, and imports no edits.
+            If dtEdits Is Nothing Then dtEdits = New DataTable("amps_edit")
 
             ' Adding the missing EOB columns makes them read as NULL, and a join on "= NULL" is
             ' never true, so eob_1_id and eob_2_id are cleared for such files; an unknown eob_ud
@@ -539,9 +542,12 @@ Partial Public Class frmMain
                         " LEFT JOIN note_status nt ON nt.note_status_ud = " & sqlStringFormat(dromp, "note_status_ud") &
                         " LEFT JOIN note_priority np ON np.note_priority_ud = " & sqlStringFormat(dromp, "note_priority_ud") &
                         " LEFT JOIN note_owner no ON no.note_owner_ud = " & sqlStringFormat(dromp, "note_owner_ud") &
-                        " LEFT JOIN cr2_service_category sc ON sc.cr2_service_category_ud = " & sqlStringFormat(dromp, "cr2_service_category_ud") & ";"
+                        " LEFT JOIN cr2_service_category sc ON sc.cr2_service_category_ud = " & sqlStringFormat(dromp, "cr2_service_category_ud") &
+                        " WHERE ao.username = @username;"
 
+                    ' Each file row updates only the options of its own user.
                     Dim cmdUpdateOption As New SqlCommand(strSqlUpdateOption, gSql.cnnPlexis)
+                    cmdUpdateOption.Parameters.AddWithValue("@username", If(dtOption.Columns.Contains("username"), dromp("username"), DBNull.Value))
                     cmdUpdateOption.ExecuteNonQuery()
 
                 Next

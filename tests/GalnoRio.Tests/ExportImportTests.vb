@@ -38,7 +38,7 @@ Public Class ExportImportTests
     End Sub
 
     <Fact>
-    Public Sub ImportUpdatesMatchingEditsAndOptionsAndTheGridsShowThem()
+    Public Sub ImportUpdatesMatchingEditsAndEachUsersOptionsAndTheGridsShowThem()
         Using server As New StandIn
             Dim ui As New Ui
             ui.Login().Run(Sub()
@@ -50,6 +50,11 @@ Public Class ExportImportTests
                                hha("eob_2_ud") = "UNKNOWN"
                                settings.Tables("amps_option").Rows(0)("note_owner_ud") = "Claims Team"
                                settings.Tables("amps_option").Rows(0)("drg_prefix") = "IM"
+                               ' A user this database lacks, with no bits in its row: it changes nothing.
+                               Dim newUser = settings.Tables("amps_option").NewRow()
+                               newUser("username") = "newuser"
+                               newUser("drg_prefix") = "NU"
+                               settings.Tables("amps_option").Rows.Add(newUser)
                                Import(ui, main, settings)
                                Dim shown = CType(main.bsEditHha(0), DataRowView)
                                Assert.Equal({3, 3, DBNull.Value}, {shown("action_id"), shown("eob_1_id"), shown("eob_2_id")})
