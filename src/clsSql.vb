@@ -10,7 +10,7 @@ Public Class clsSql
     Public strUserPWD As String = ""
     Public strTrusted As String = ""
     ' True when the last Connect failed.
-    Public strDatabaseError As Boolean = False
+    Public blnDatabaseError As Boolean = False
     Public Connection As SqlConnection
 
     ''' <summary>
@@ -25,7 +25,7 @@ Public Class clsSql
     ''' <summary>
     ''' Opens the connection to the database on the server, with Windows authentication when
     ''' trusted is "Yes", else with the user id and password. A failure is shown and sets
-    ''' strDatabaseError.
+    ''' blnDatabaseError.
     ''' </summary>
     Public Sub Connect(server As String, database As String, trusted As String, userId As String, password As String)
         Dim csb As New SqlConnectionStringBuilder
@@ -38,14 +38,14 @@ Public Class clsSql
             csb.Password = password
         End If
 
-        strDatabaseError = False
+        blnDatabaseError = False
         If Connection IsNot Nothing Then Connection.Close()
         Try
             Connection = New SqlConnection(csb.ConnectionString)
             Connection.Open()
         Catch ex As Exception
             MsgBox("Error: Data Base Connection" & vbCrLf & ex.Message, MsgBoxStyle.Critical, "Connection Error")
-            strDatabaseError = True
+            blnDatabaseError = True
         End Try
     End Sub
 End Class

@@ -48,8 +48,6 @@ Public Class frmConnect
         regSubKey.Close()
     End Sub
     Private Sub btnOkay_Click(sender As System.Object, e As System.EventArgs) Handles btnOkay.Click
-        Dim strUserDomain As String = SystemInformation.UserDomainName
-
         blnConnectionError = False
 
         If Len(cboDatabase.Text) > 0 Then
@@ -76,10 +74,10 @@ Public Class frmConnect
                 regKey.Close()
 
                 gSql.Connect(gSql.strServer, gSql.strDatabase, gSql.strTrusted, gSql.strUserID, gSql.strUserPWD)
-                If gSql.strDatabaseError Then blnConnectionError = True
+                If gSql.blnDatabaseError Then blnConnectionError = True
 
             Catch err As Exception
-                MsgBox("Error: Data Base Connection" & vbCrLf & err.Message.ToString, MsgBoxStyle.Critical, "Connection Error")
+                MsgBox("Error: Data Base Connection" & vbCrLf & err.Message, MsgBoxStyle.Critical, "Connection Error")
                 blnConnectionError = True
             End Try
         End If

@@ -1,4 +1,3 @@
-Imports GalnoRio.Edits
 Imports System.Data.SqlClient
 Imports System.Windows
 Imports System.Xml
@@ -429,8 +428,6 @@ Partial Public Class frmMain
     ''' null or the column is missing.
     ''' </summary>
     Private Function sqlIntegerFormat(dr As DataRow, col As String) As String
-        ' Note IIf() returns type Object
-
         If dr.Table.Columns.Contains(col) Then
             If IsDBNull(dr(col)) Then Return "NULL"
             Return CLng(dr(col)).ToString
@@ -504,50 +501,50 @@ Partial Public Class frmMain
             Dim dtOption As DataTable = dsImport.Tables("amps_option")
             If dtOption Is Nothing = False Then
 
-                For Each dromp As DataRow In dtOption.Rows
+                For Each drOption As DataRow In dtOption.Rows
 
                     Dim strSqlUpdateOption As String
 
                     'Amp$ PCM Columns - New users will get defaults, make mods to existing records
                     strSqlUpdateOption = "UPDATE ao SET " &
-                        " username = " & sqlStringFormat(dromp, "username") &
-                        ", password = " & sqlStringFormat(dromp, "password") &
-                        ", pricing_info = " & sqlBitFormat(dromp, "pricing_info") &
-                        ", create_udf = " & sqlBitFormat(dromp, "create_udf") &
-                        ", claim_udf = " & sqlBitFormat(dromp, "claim_udf") &
-                        ", create_note = " & sqlBitFormat(dromp, "create_note") &
+                        " username = " & sqlStringFormat(drOption, "username") &
+                        ", password = " & sqlStringFormat(drOption, "password") &
+                        ", pricing_info = " & sqlBitFormat(drOption, "pricing_info") &
+                        ", create_udf = " & sqlBitFormat(drOption, "create_udf") &
+                        ", claim_udf = " & sqlBitFormat(drOption, "claim_udf") &
+                        ", create_note = " & sqlBitFormat(drOption, "create_note") &
                         ", note_category_id = nc.note_category_id " &
                         ", note_subject_id = ns.note_subject_id " &
                         ", note_status_id = nt.note_status_id " &
                         ", note_priority_id = np.note_priority_id " &
                         ", note_owner_id = no.note_owner_id " &
-                        ", create_episode = " & sqlBitFormat(dromp, "create_episode") &
+                        ", create_episode = " & sqlBitFormat(drOption, "create_episode") &
                         ", service_category_id = sc.cr2_service_category_id " &
-                        ", update_drg = " & sqlBitFormat(dromp, "update_drg") &
-                        ", drg_prefix = " & sqlStringFormat(dromp, "drg_prefix")
+                        ", update_drg = " & sqlBitFormat(drOption, "update_drg") &
+                        ", drg_prefix = " & sqlStringFormat(drOption, "drg_prefix")
 
                     'Amp$ PCM Columns that may not exist in the xml
                     If dtOption.Columns.Contains("hmo_claim") Then
                         strSqlUpdateOption = strSqlUpdateOption &
-                            ", hmo_claim = " & sqlBitFormat(dromp, "hmo_claim") &
-                            ", pass_thru = " & sqlBitFormat(dromp, "pass_thru") &
-                            ", allow_termed = " & sqlBitFormat(dromp, "allow_termed")
+                            ", hmo_claim = " & sqlBitFormat(drOption, "hmo_claim") &
+                            ", pass_thru = " & sqlBitFormat(drOption, "pass_thru") &
+                            ", allow_termed = " & sqlBitFormat(drOption, "allow_termed")
                     End If
 
                     strSqlUpdateOption = strSqlUpdateOption &
-                        ", active = " & sqlBitFormat(dromp, "active") &
+                        ", active = " & sqlBitFormat(drOption, "active") &
                         " FROM amps_option ao" &
-                        " LEFT JOIN note_category nc ON nc.note_category_ud = " & sqlStringFormat(dromp, "note_category_ud") &
-                        " LEFT JOIN note_subject ns ON ns.note_subject_ud = " & sqlStringFormat(dromp, "note_subject_ud") &
-                        " LEFT JOIN note_status nt ON nt.note_status_ud = " & sqlStringFormat(dromp, "note_status_ud") &
-                        " LEFT JOIN note_priority np ON np.note_priority_ud = " & sqlStringFormat(dromp, "note_priority_ud") &
-                        " LEFT JOIN note_owner no ON no.note_owner_ud = " & sqlStringFormat(dromp, "note_owner_ud") &
-                        " LEFT JOIN cr2_service_category sc ON sc.cr2_service_category_ud = " & sqlStringFormat(dromp, "cr2_service_category_ud") &
+                        " LEFT JOIN note_category nc ON nc.note_category_ud = " & sqlStringFormat(drOption, "note_category_ud") &
+                        " LEFT JOIN note_subject ns ON ns.note_subject_ud = " & sqlStringFormat(drOption, "note_subject_ud") &
+                        " LEFT JOIN note_status nt ON nt.note_status_ud = " & sqlStringFormat(drOption, "note_status_ud") &
+                        " LEFT JOIN note_priority np ON np.note_priority_ud = " & sqlStringFormat(drOption, "note_priority_ud") &
+                        " LEFT JOIN note_owner no ON no.note_owner_ud = " & sqlStringFormat(drOption, "note_owner_ud") &
+                        " LEFT JOIN cr2_service_category sc ON sc.cr2_service_category_ud = " & sqlStringFormat(drOption, "cr2_service_category_ud") &
                         " WHERE ao.username = @username;"
 
                     ' Each file row updates only the options of its own user.
                     Dim cmdUpdateOption As New SqlCommand(strSqlUpdateOption, gSql.cnnPlexis)
-                    cmdUpdateOption.Parameters.AddWithValue("@username", If(dtOption.Columns.Contains("username"), dromp("username"), DBNull.Value))
+                    cmdUpdateOption.Parameters.AddWithValue("@username", If(dtOption.Columns.Contains("username"), drOption("username"), DBNull.Value))
                     cmdUpdateOption.ExecuteNonQuery()
 
                 Next

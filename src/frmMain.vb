@@ -1,8 +1,6 @@
 Partial Public Class frmMain
     Inherits System.Windows.Forms.Form
 
-    'Test Tab code
-
     Private Sub frmMain_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Dim formLogin As frmConnect
         formLogin = New frmConnect
@@ -178,17 +176,17 @@ Partial Public Class frmMain
     ''' gridCheck as table "check".
     ''' </summary>
     Private Sub UpdateCheck()
-        Dim bsCheck As SqlClient.SqlCommand
+        Dim cmdCheck As SqlClient.SqlCommand
 
         'Set up command
-        bsCheck = New SqlClient.SqlCommand
-        With bsCheck
+        cmdCheck = New SqlClient.SqlCommand
+        With cmdCheck
             .CommandType = System.Data.CommandType.StoredProcedure
             .CommandText = "amps_check_config"
             .Connection = gSql.Connection
         End With
         'Load data into data set
-        dsCheck.Load(bsCheck.ExecuteReader, LoadOption.OverwriteChanges, "check")
+        dsCheck.Load(cmdCheck.ExecuteReader, LoadOption.OverwriteChanges, "check")
         gridCheck.DataSource = dsCheck.Tables("check")
     End Sub
 
@@ -196,17 +194,17 @@ Partial Public Class frmMain
     ''' Reads the whole amps_log table in id order and binds it to dgLog as table "log".
     ''' </summary>
     Private Sub UpdateLog()
-        Dim bsLog As SqlClient.SqlCommand
+        Dim cmdLog As SqlClient.SqlCommand
 
         'Set up command
-        bsLog = New SqlClient.SqlCommand
-        With bsLog
+        cmdLog = New SqlClient.SqlCommand
+        With cmdLog
             .CommandType = System.Data.CommandType.Text
             .CommandText = "SELECT * FROM amps_log ORDER BY amps_log_id;"
             .Connection = gSql.Connection
         End With
         'Load data into data set
-        dsLog.Load(bsLog.ExecuteReader, LoadOption.OverwriteChanges, "log")
+        dsLog.Load(cmdLog.ExecuteReader, LoadOption.OverwriteChanges, "log")
         dgLog.DataSource = dsLog.Tables("log")
 
         'Hide ID column
